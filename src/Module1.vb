@@ -69,7 +69,7 @@ Module Module1
             di = New DirectoryInfo(DrivePachHDD)
             diA = di.GetDirectories
             For Each dri In diA
-                Form1.FolderList.Items.Add(dri.ToString)
+                Form1.FolderList.Items.Add(dri.Name)
             Next dri
         End If
     End Function
@@ -89,7 +89,7 @@ Module Module1
             di = New DirectoryInfo(DrivePachHDD2)
             diA = di.GetDirectories
             For Each dri In diA
-                FormCopy.FolderList2.Items.Add(dri.ToString)
+                FormCopy.FolderList2.Items.Add(dri.Name)
             Next dri
         End If
     End Function
@@ -171,7 +171,7 @@ Module Module1
             di = New DirectoryInfo(targetf)
             diA = di.GetDirectories
             For Each dir In diA
-                Form1.FolderList.Items.Add(dir.ToString)
+                Form1.FolderList.Items.Add(dir.Name)
             Next dir
             Form1.txtTarget.Text = targetf
         End If
@@ -191,7 +191,7 @@ Module Module1
             di = New DirectoryInfo(targetfNew)
             diA = di.GetDirectories
             For Each dir In diA
-                FormCopy.FolderList2.Items.Add(dir.ToString)
+                FormCopy.FolderList2.Items.Add(dir.Name)
             Next dir
             FormCopy.txtTarget2.Text = targetfNew
         End If
@@ -309,8 +309,8 @@ Module Module1
         Dim aryFi As FileInfo() = di.GetFiles(ImageTypes)
         Dim fi As FileInfo
         For Each fi In aryFi
-            Form1.FileList.Items.Add(fi.ToString)
-            Form1.FileList2.Items.Add(fi.ToString)
+            Form1.FileList.Items.Add(fi.Name)
+            Form1.FileList2.Items.Add(fi.Name)
         Next
         ' The two browse cursors sit past opposite ends. The first "next" selects index 0 and the
         ' first "previous" selects the last item. They move independently of each other.
@@ -624,8 +624,9 @@ Module Module1
         If targetImage = "" Then
         Else
             If File.Exists(targetImage) Then
-                ' The image is written back over the file it was opened from.
-                Form1.PictureBox1.Image.Save(targetImage)
+                ' The image is written back over the file it was opened from. Image.Save hands the
+                ' path to native code, so it gets the system's own separator.
+                Form1.PictureBox1.Image.Save(targetImage.Replace("\", Path.DirectorySeparatorChar))
             End If
         End If
     End Function
