@@ -239,10 +239,10 @@ Public Class Form1
     End Sub
     Private Sub btnRotate270_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotate270.Click
 
-        ' The rotation changes the image object that the box already holds. Assigning it back
-        ' makes the box repaint it before it is saved.
+        ' The rotation turns a copy of the image that the box holds, since libgdiplus (Mono) fails
+        ' to turn an image it has drawn. Assigning it makes the box show it before it is saved.
         If PictureBox1.Image IsNot Nothing Then
-            Dim img As Image = PictureBox1.Image
+            Dim img As Image = PictureBox1.Image.Clone
             img.RotateFlip(RotateFlipType.Rotate90FlipNone)
             PictureBox1.Image = img
             ImageSave()
@@ -252,7 +252,7 @@ Public Class Form1
     Private Sub btnRotate90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotate90.Click
 
         If PictureBox1.Image IsNot Nothing Then
-            Dim img As Image = PictureBox1.Image
+            Dim img As Image = PictureBox1.Image.Clone
             img.RotateFlip(RotateFlipType.Rotate270FlipNone)
             PictureBox1.Image = img
             ImageSave()
