@@ -56,10 +56,11 @@ Public MustInherit Class FormTest
         Next
     End Sub
 
-    ''' <summary>Clicks a file in FileList, which opens it.</summary>
+    ''' <summary>Clicks a file in FileList, which opens it, and lets the window paint it.</summary>
     Protected Sub ClickFile(name As String)
         Main.FileList.SelectedItem = name
         Raise(Main.FileList, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Application.DoEvents()
     End Sub
 
     Protected Sub CheckFiles(ParamArray names() As String)

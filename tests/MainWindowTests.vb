@@ -155,7 +155,7 @@ Public Class MainWindowTests
             Assert.Equal(New Size(40, 20), img.Size)
         End Using
         Assert.Equal(7, Files("pics").Length)
-        Assert.DoesNotContain(Directory.GetFiles("/"), Function(f) f.Contains(Path.GetFileName(Root)))
+        Assert.DoesNotContain(Directory.GetFiles(Path.GetDirectoryName(Root)), Function(f) f.Contains(Path.GetFileName(Root)))
     End Sub
 
     <Fact>
