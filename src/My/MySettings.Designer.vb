@@ -43,9 +43,6 @@ Namespace My
             End Get
         End Property
     End Class
-End Namespace
-
-Namespace My
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
