@@ -217,10 +217,11 @@ Module Module1
         Form1.PictureBox1.Height = 385
         If targetf <> "" Then
             If IO.File.Exists(targetImage) Then
-                Dim fs As New FileStream(targetImage, FileMode.Open)
+                ' The image reads its stream for as long as it lives, so the file is read into
+                ' memory, which stays open, and the file is left free to be saved over.
+                Dim fs As New MemoryStream(File.ReadAllBytes(targetImage))
                 Dim img As Image
                 img = Image.FromStream(fs)
-                fs.Close()
                 Form1.PictureBox1.Image = img
 
                 Dim attr As System.IO.FileAttributes

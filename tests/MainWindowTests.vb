@@ -77,7 +77,10 @@ Public Class MainWindowTests
     <Fact>
     Sub ClickingAFileShowsThePictureAndItsInfo()
         OpenFolders("pics")
-        ClickFile("a.jpg")
+        ' Another program holds the file open for reading only.
+        Using held As New FileStream(Path.Combine(Root, "pics", "a.jpg"), FileMode.Open, FileAccess.Read, FileShare.Read)
+            ClickFile("a.jpg")
+        End Using
         Assert.NotNull(Main.PictureBox1.Image)
         Assert.Equal(Drive & "pics\a.jpg", Main.lblFile.Text)
         Assert.EndsWith(" KB", Main.lblSize.Text)
