@@ -418,13 +418,17 @@ Module Module1
                     fullPath = targetf & "\" & Form1.FileList2.Items(i)
                     Dim fileName As String = Path.GetFileName(fullPath)
                     targetToCopy = targetSelect & "\" & fileName
-                    ' If a file of that name exists, the copy is made as "CopyOf_" plus the name.
-                    ' File.Copy with no overwrite flag throws if that name is taken as well.
+                    ' If a file of that name exists, the copy is made as "CopyOf_" plus the name,
+                    ' and "CopyOf_" is put in front again for as long as that name is taken too.
                     If File.Exists(targetToCopy) = False Then
                         File.Copy(targetFromCopy, targetToCopy)
                         CountImage = CountImage + 1
                     Else
                         targetToCopy = targetSelect & "\CopyOf_" & fileName
+                        Do While File.Exists(targetToCopy)
+                            fileName = "CopyOf_" & fileName
+                            targetToCopy = targetSelect & "\CopyOf_" & fileName
+                        Loop
                         File.Copy(targetFromCopy, targetToCopy)
                         CountImage = CountImage + 1
                     End If

@@ -43,6 +43,8 @@ Public Class CopyRenameTests
         File.Copy(Path.Combine(Root, "pics", "a.jpg"), Path.Combine(Root, "other", "a.jpg"))
         Assert.Equal({"ProFiles"}, WithModals(Sub() GetSelectedImg()))
         Assert.Equal({"CopyOf_a.jpg", "a.jpg"}, Files("other"))
+        Assert.Equal({"ProFiles"}, WithModals(Sub() GetSelectedImg()))
+        Assert.Equal({"CopyOf_CopyOf_a.jpg", "CopyOf_a.jpg", "a.jpg"}, Files("other"))
     End Sub
 
     <Fact>
