@@ -31,7 +31,7 @@ Public Class FormMultipleR
         comboSeprationI.Items.Add("=")
         comboSeprationI.Items.Add("_")
         comboSeprationI.Items.Add("%")
-        comboSeprationI.Items.Add("?")
+        comboSeprationI.Items.Add("#")
         comboSeprationI.Items.Add("@")
         comboSeprationI.Items.Add("~")
         comboSeprationI.Items.Add("$")

@@ -577,7 +577,7 @@ Module Module1
             Case 7
                 Separation = "%"
             Case 8
-                Separation = "?"
+                Separation = "#"
             Case 9
                 Separation = "@"
             Case 10

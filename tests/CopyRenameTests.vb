@@ -133,6 +133,13 @@ Public Class CopyRenameTests
         MultipleRename()
         Assert.Equal({"1-x.jpg", "2-x.jpeg", "3-x.png", "NewRenamed-2-x.jpeg"}, Files("pics").Where(Function(f) f.Contains("x.")))
         Assert.Equal(0, Main.FileList2.CheckedItems.Count)
+        CheckFiles("1-x.jpg", "3-x.png")
+        batch = Forms.FormMultipleR
+        batch.Show()
+        batch.txtMainName.Text = "y"
+        batch.comboSeprationI.SelectedIndex = 8
+        MultipleRename()
+        Assert.Equal({"y#0.jpg", "y#1.png"}, Files("pics").Where(Function(f) f.StartsWith("y")))
     End Sub
 
     <Fact>
