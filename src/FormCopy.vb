@@ -28,7 +28,7 @@ Public Class FormCopy
         Me.Close()
     End Sub
     Private Sub txtFolderName_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFolderName.KeyPress
-        ' Codes are ASCII for " * / : < > \ |, which Windows forbids in folder names; swallowing
+        ' Codes are ASCII for " * / : < > ? \ |, which Windows forbids in folder names; swallowing
         ' the key keeps them out of the typed name.
         If Asc(e.KeyChar) = 34 Then e.Handled = True
         If Asc(e.KeyChar) = 42 Then e.Handled = True
@@ -36,6 +36,7 @@ Public Class FormCopy
         If Asc(e.KeyChar) = 58 Then e.Handled = True
         If Asc(e.KeyChar) = 60 Then e.Handled = True
         If Asc(e.KeyChar) = 62 Then e.Handled = True
+        If Asc(e.KeyChar) = 63 Then e.Handled = True
         If Asc(e.KeyChar) = 92 Then e.Handled = True
         If Asc(e.KeyChar) = 124 Then e.Handled = True
     End Sub

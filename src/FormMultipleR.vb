@@ -39,7 +39,7 @@ Public Class FormMultipleR
     End Sub
 
     ''' <summary>
-    ''' Key strokes for the eight characters below are dropped; Backspace and other keys still pass.
+    ''' Key strokes for the nine characters below are dropped; Backspace and other keys still pass.
     ''' </summary>
     Private Sub txtMainName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMainName.KeyPress
         If Asc(e.KeyChar) = 34 Then e.Handled = True '"
@@ -48,6 +48,7 @@ Public Class FormMultipleR
         If Asc(e.KeyChar) = 58 Then e.Handled = True ':
         If Asc(e.KeyChar) = 60 Then e.Handled = True '<
         If Asc(e.KeyChar) = 62 Then e.Handled = True '>
+        If Asc(e.KeyChar) = 63 Then e.Handled = True '?
         If Asc(e.KeyChar) = 92 Then e.Handled = True '\
         If Asc(e.KeyChar) = 124 Then e.Handled = True '|
     End Sub

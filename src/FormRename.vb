@@ -28,7 +28,7 @@ Public Class FormRename
     End Sub
 
     ''' <summary>
-    ''' The same filter as the batch dialog drops the eight characters below as they are typed.
+    ''' The same filter as the batch dialog drops the nine characters below as they are typed.
     ''' </summary>
     Private Sub txtSetNewName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSetNewName.KeyPress
 
@@ -38,6 +38,7 @@ Public Class FormRename
         If Asc(e.KeyChar) = 58 Then e.Handled = True ':
         If Asc(e.KeyChar) = 60 Then e.Handled = True '<
         If Asc(e.KeyChar) = 62 Then e.Handled = True '>
+        If Asc(e.KeyChar) = 63 Then e.Handled = True '?
         If Asc(e.KeyChar) = 92 Then e.Handled = True '\
         If Asc(e.KeyChar) = 124 Then e.Handled = True '|
 
