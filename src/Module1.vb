@@ -641,6 +641,8 @@ Module Module1
     '====================================================
 
     Function HideImgFile() As Integer
+        ' No image has been opened yet, or it has been renamed since.
+        If File.Exists(targetImage) = False Then Exit Function
         Dim fsyImg = My.Computer.FileSystem.GetFileInfo(targetImage)
         ' Or adds Hidden and keeps the file's other attributes.
         fsyImg.Attributes = fsyImg.Attributes Or IO.FileAttributes.Hidden
@@ -651,6 +653,7 @@ Module Module1
     '====================================================
 
     Function ShowImgFile() As Integer
+        If File.Exists(targetImage) = False Then Exit Function
         ' Setting Normal replaces every attribute, including read-only and archive, not just
         ' Hidden.
         Dim Normal As FileAttributes = FileAttributes.Normal

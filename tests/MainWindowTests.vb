@@ -165,6 +165,9 @@ Public Class MainWindowTests
     Sub FileMenusShowTheHiddenNoticeAndMakeAFileVisible()
         Draw("pics/.h.jpg", ImageFormat.Jpeg)
         OpenFolders("pics")
+        ' No image opened yet: the menus leave every file as it is.
+        Main.OptHideToolStripMenuItem1.PerformClick()
+        Main.OptUnHideToolStripMenuItem1.PerformClick()
         ClickFile(".h.jpg")
         Assert.True(Main.lblImageIsHidden.Visible)
         Dim a = Path.Combine(Root, "pics", "a.jpg")
