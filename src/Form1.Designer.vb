@@ -47,7 +47,7 @@ Partial Class Form1
         Me.btnPrev = New System.Windows.Forms.Button()
         Me.lblFile = New System.Windows.Forms.Label()
         Me.lblSize = New System.Windows.Forms.Label()
-        Me.lblDimenssion = New System.Windows.Forms.Label()
+        Me.lblDimension = New System.Windows.Forms.Label()
         Me.txtTarget = New System.Windows.Forms.TextBox()
         Me.BtnHome = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -60,7 +60,7 @@ Partial Class Form1
         Me.Zoom50ToolStripMenuItem4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Zoom25ToolStripMenuItem5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.MnuMaimMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MnuMainMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MnuRefreshDriversToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.MnuMultipleCopyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -322,14 +322,14 @@ Partial Class Form1
         Me.lblSize.TabIndex = 18
         Me.lblSize.Text = "---"
         '
-        'lblDimenssion
+        'lblDimension
         '
-        Me.lblDimenssion.AutoSize = True
-        Me.lblDimenssion.Location = New System.Drawing.Point(271, 453)
-        Me.lblDimenssion.Name = "lblDimenssion"
-        Me.lblDimenssion.Size = New System.Drawing.Size(16, 13)
-        Me.lblDimenssion.TabIndex = 19
-        Me.lblDimenssion.Text = "---"
+        Me.lblDimension.AutoSize = True
+        Me.lblDimension.Location = New System.Drawing.Point(271, 453)
+        Me.lblDimension.Name = "lblDimension"
+        Me.lblDimension.Size = New System.Drawing.Size(16, 13)
+        Me.lblDimension.TabIndex = 19
+        Me.lblDimension.Text = "---"
         '
         'txtTarget
         '
@@ -419,19 +419,19 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MnuMaimMenuToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MnuMainMenuToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(714, 24)
         Me.MenuStrip1.TabIndex = 25
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'MnuMaimMenuToolStripMenuItem
+        'MnuMainMenuToolStripMenuItem
         '
-        Me.MnuMaimMenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MnuRefreshDriversToolStripMenuItem, Me.ToolStripSeparator1, Me.MnuMultipleCopyToolStripMenuItem, Me.MnuMultipleRenameToolStripMenuItem, Me.ToolStripSeparator2, Me.MnuAboutToolStripMenuItem})
-        Me.MnuMaimMenuToolStripMenuItem.Name = "MnuMaimMenuToolStripMenuItem"
-        Me.MnuMaimMenuToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
-        Me.MnuMaimMenuToolStripMenuItem.Text = "Меню"
+        Me.MnuMainMenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MnuRefreshDriversToolStripMenuItem, Me.ToolStripSeparator1, Me.MnuMultipleCopyToolStripMenuItem, Me.MnuMultipleRenameToolStripMenuItem, Me.ToolStripSeparator2, Me.MnuAboutToolStripMenuItem})
+        Me.MnuMainMenuToolStripMenuItem.Name = "MnuMainMenuToolStripMenuItem"
+        Me.MnuMainMenuToolStripMenuItem.Size = New System.Drawing.Size(53, 20)
+        Me.MnuMainMenuToolStripMenuItem.Text = "Меню"
         '
         'MnuRefreshDriversToolStripMenuItem
         '
@@ -607,7 +607,7 @@ Partial Class Form1
         Me.Controls.Add(Me.txtTarget)
         Me.Controls.Add(Me.lblSize)
         Me.Controls.Add(Me.lblFile)
-        Me.Controls.Add(Me.lblDimenssion)
+        Me.Controls.Add(Me.lblDimension)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.TabControl1)
@@ -664,7 +664,7 @@ Partial Class Form1
     Friend WithEvents FileTypeList2 As System.Windows.Forms.ComboBox
     Friend WithEvents lblFile As System.Windows.Forms.Label
     Friend WithEvents lblSize As System.Windows.Forms.Label
-    Friend WithEvents lblDimenssion As System.Windows.Forms.Label
+    Friend WithEvents lblDimension As System.Windows.Forms.Label
     Friend WithEvents txtTarget As System.Windows.Forms.TextBox
     Friend WithEvents BtnHome As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -677,7 +677,7 @@ Partial Class Form1
     Friend WithEvents Zoom50ToolStripMenuItem4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Zoom25ToolStripMenuItem5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblDpiW As System.Windows.Forms.Label
-    Friend WithEvents MnuMaimMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MnuMainMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lblDpiH As System.Windows.Forms.Label
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel

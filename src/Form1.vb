@@ -44,8 +44,8 @@ Public Class Form1
 
         ' A new drive resets the current path to its root and clears both file lists before they
         ' are reloaded.
-        DrivePachHDD = DriversList.Text
-        targetf = DrivePachHDD
+        DrivePathHDD = DriversList.Text
+        targetf = DrivePathHDD
 
         GetFolders()
         FileList.Items.Clear()
@@ -59,10 +59,10 @@ Public Class Form1
         targetfBef = targetf
         txtTarget.Text = ""
 
-        ' Only the drive root is joined without a separator, so DrivePachHDD is expected to end in
+        ' Only the drive root is joined without a separator, so DrivePathHDD is expected to end in
         ' one. For example, "C:\" + "Pics" gives "C:\Pics", then "C:\Pics" + "\" + "Trip" gives
         ' "C:\Pics\Trip".
-        If targetf = DrivePachHDD Then
+        If targetf = DrivePathHDD Then
             targetf = targetf + FolderList.Text
         Else
             targetf = targetf + "\" + FolderList.Text

@@ -33,7 +33,7 @@ Partial Class FormCopy
         Me.btnNewFolder = New System.Windows.Forms.Button
         Me.btnCopy = New System.Windows.Forms.Button
         Me.btnCancel = New System.Windows.Forms.Button
-        Me.lblExostingFolder = New System.Windows.Forms.Label
+        Me.lblExistingFolder = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
@@ -129,16 +129,16 @@ Partial Class FormCopy
         Me.btnCancel.Text = "Отказ"
         Me.btnCancel.UseVisualStyleBackColor = True
         '
-        'lblExostingFolder
+        'lblExistingFolder
         '
-        Me.lblExostingFolder.AutoSize = True
-        Me.lblExostingFolder.ForeColor = System.Drawing.Color.Red
-        Me.lblExostingFolder.Location = New System.Drawing.Point(9, 326)
-        Me.lblExostingFolder.Name = "lblExostingFolder"
-        Me.lblExostingFolder.Size = New System.Drawing.Size(261, 13)
-        Me.lblExostingFolder.TabIndex = 11
-        Me.lblExostingFolder.Text = "Съществува папка със същото име! Задай друго!"
-        Me.lblExostingFolder.Visible = False
+        Me.lblExistingFolder.AutoSize = True
+        Me.lblExistingFolder.ForeColor = System.Drawing.Color.Red
+        Me.lblExistingFolder.Location = New System.Drawing.Point(9, 326)
+        Me.lblExistingFolder.Name = "lblExistingFolder"
+        Me.lblExistingFolder.Size = New System.Drawing.Size(261, 13)
+        Me.lblExistingFolder.TabIndex = 11
+        Me.lblExistingFolder.Text = "Съществува папка със същото име! Задай друго!"
+        Me.lblExistingFolder.Visible = False
         '
         'Label3
         '
@@ -155,7 +155,7 @@ Partial Class FormCopy
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(294, 402)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.lblExostingFolder)
+        Me.Controls.Add(Me.lblExistingFolder)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnCopy)
         Me.Controls.Add(Me.btnNewFolder)
@@ -188,6 +188,6 @@ Partial Class FormCopy
     Friend WithEvents btnNewFolder As System.Windows.Forms.Button
     Friend WithEvents btnCopy As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents lblExostingFolder As System.Windows.Forms.Label
+    Friend WithEvents lblExistingFolder As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
 End Class

@@ -7,10 +7,10 @@ Public Class FormCopy
 
         GetDrivers2()
     End Sub
-    Private Sub DriveList2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DriversList2.SelectedIndexChanged
+    Private Sub DriversList2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DriversList2.SelectedIndexChanged
         ' Picking a drive resets the current path to that drive's root.
-        DrivePachHDD2 = DriversList2.Text
-        targetfNew = DrivePachHDD2
+        DrivePathHDD2 = DriversList2.Text
+        targetfNew = DrivePathHDD2
 
         GetFolders2()
         LoadFilesList2()
@@ -48,7 +48,7 @@ Public Class FormCopy
         txtTarget2.Text = ""
         ' At the drive root the name is appended as is; below it a "\" goes first, e.g. "D:\" then
         ' "D:\Pics" then "D:\Pics\Old".
-        If targetfNew = DrivePachHDD2 Then
+        If targetfNew = DrivePathHDD2 Then
             targetfNew &= FolderList2.Text
         Else
             targetfNew &= "\" & FolderList2.Text

@@ -29,7 +29,7 @@ Partial Class FormMultipleR
         Me.Label3 = New System.Windows.Forms.Label()
         Me.comboPositionI = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.comboSeprationI = New System.Windows.Forms.ComboBox()
+        Me.comboSeparationI = New System.Windows.Forms.ComboBox()
         Me.btnSetNames = New System.Windows.Forms.Button()
         Me.btnCancel = New System.Windows.Forms.Button()
         CType(Me.txtIndexStartAt, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -97,15 +97,15 @@ Partial Class FormMultipleR
         Me.Label4.TabIndex = 6
         Me.Label4.Text = "Отдели индекс от име с:"
         '
-        'comboSeprationI
+        'comboSeparationI
         '
-        Me.comboSeprationI.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.comboSeprationI.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.comboSeprationI.FormattingEnabled = True
-        Me.comboSeprationI.Location = New System.Drawing.Point(134, 104)
-        Me.comboSeprationI.Name = "comboSeprationI"
-        Me.comboSeprationI.Size = New System.Drawing.Size(110, 21)
-        Me.comboSeprationI.TabIndex = 7
+        Me.comboSeparationI.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.comboSeparationI.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.comboSeparationI.FormattingEnabled = True
+        Me.comboSeparationI.Location = New System.Drawing.Point(134, 104)
+        Me.comboSeparationI.Name = "comboSeparationI"
+        Me.comboSeparationI.Size = New System.Drawing.Size(110, 21)
+        Me.comboSeparationI.TabIndex = 7
         '
         'btnSetNames
         '
@@ -133,7 +133,7 @@ Partial Class FormMultipleR
         Me.ClientSize = New System.Drawing.Size(254, 162)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnSetNames)
-        Me.Controls.Add(Me.comboSeprationI)
+        Me.Controls.Add(Me.comboSeparationI)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.comboPositionI)
         Me.Controls.Add(Me.Label3)
@@ -161,7 +161,7 @@ Partial Class FormMultipleR
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents comboPositionI As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents comboSeprationI As System.Windows.Forms.ComboBox
+    Friend WithEvents comboSeparationI As System.Windows.Forms.ComboBox
     Friend WithEvents btnSetNames As System.Windows.Forms.Button
     Friend WithEvents btnCancel As System.Windows.Forms.Button
 End Class

@@ -8,12 +8,12 @@ Public Class FormMultipleR
         ' A failing step is skipped and the rest still run.
         On Error Resume Next
         comboPositionI.Enabled = True
-        comboSeprationI.Enabled = True
+        comboSeparationI.Enabled = True
         txtMainName.Enabled = True
         txtIndexStartAt.Enabled = True
         ' Clearing first keeps a reload from adding the entries twice.
         comboPositionI.Items.Clear()
-        comboSeprationI.Items.Clear()
+        comboSeparationI.Items.Clear()
         txtMainName.Text = ""
         txtIndexStartAt.Value = 0
         '-------------------------------------------
@@ -23,19 +23,19 @@ Public Class FormMultipleR
 
 
         ' Index 0 means no separator; the default set below is index 1, "-".
-        comboSeprationI.Items.Add("Без разделител")
-        comboSeprationI.Items.Add("-")
-        comboSeprationI.Items.Add("--")
-        comboSeprationI.Items.Add("+")
-        comboSeprationI.Items.Add("++")
-        comboSeprationI.Items.Add("=")
-        comboSeprationI.Items.Add("_")
-        comboSeprationI.Items.Add("%")
-        comboSeprationI.Items.Add("#")
-        comboSeprationI.Items.Add("@")
-        comboSeprationI.Items.Add("~")
-        comboSeprationI.Items.Add("$")
-        comboSeprationI.SelectedIndex = 1
+        comboSeparationI.Items.Add("Без разделител")
+        comboSeparationI.Items.Add("-")
+        comboSeparationI.Items.Add("--")
+        comboSeparationI.Items.Add("+")
+        comboSeparationI.Items.Add("++")
+        comboSeparationI.Items.Add("=")
+        comboSeparationI.Items.Add("_")
+        comboSeparationI.Items.Add("%")
+        comboSeparationI.Items.Add("#")
+        comboSeparationI.Items.Add("@")
+        comboSeparationI.Items.Add("~")
+        comboSeparationI.Items.Add("$")
+        comboSeparationI.SelectedIndex = 1
     End Sub
 
     ''' <summary>
@@ -61,7 +61,7 @@ Public Class FormMultipleR
             txtMainName.Enabled = False
             txtIndexStartAt.Enabled = False
             comboPositionI.Enabled = False
-            comboSeprationI.Enabled = False
+            comboSeparationI.Enabled = False
 
             MultipleRename()
 

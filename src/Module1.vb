@@ -4,8 +4,8 @@ Module Module1
 
     Public CountFiles As String = 0
     Public CountSpecificFiles As String = 0
-    Public DrivePachHDD As String
-    Public DrivePachHDD2 As String
+    Public DrivePathHDD As String
+    Public DrivePathHDD2 As String
     Public targetf As String
     Public targetfBef As String
     Public targetImage As String
@@ -35,7 +35,7 @@ Module Module1
     '====================================================
 
     Function GetDrivers() As Integer
-        ' Each entry is a drive root name, such as "C:\", which later becomes DrivePachHDD.
+        ' Each entry is a drive root name, such as "C:\", which later becomes DrivePathHDD.
         Form1.DriversList.Items.Clear()
         For Each dr As DriveInfo In DriveInfo.GetDrives()
             Form1.DriversList.Items.Add(dr.Name)
@@ -66,7 +66,7 @@ Module Module1
             Dim di As DirectoryInfo
             Dim diA() As DirectoryInfo
             Dim dri As DirectoryInfo
-            di = New DirectoryInfo(DrivePachHDD)
+            di = New DirectoryInfo(DrivePathHDD)
             diA = di.GetDirectories
             For Each dri In diA
                 Form1.FolderList.Items.Add(dri.Name)
@@ -86,7 +86,7 @@ Module Module1
             Dim di As DirectoryInfo
             Dim diA() As DirectoryInfo
             Dim dri As DirectoryInfo
-            di = New DirectoryInfo(DrivePachHDD2)
+            di = New DirectoryInfo(DrivePathHDD2)
             diA = di.GetDirectories
             For Each dri In diA
                 FormCopy.FolderList2.Items.Add(dri.Name)
@@ -203,10 +203,10 @@ Module Module1
 
     Function OpenImage() As Integer
         On Error Resume Next
-        ' DrivePachHDD is a drive name such as "C:\", which already ends in a backslash, so a
+        ' DrivePathHDD is a drive name such as "C:\", which already ends in a backslash, so a
         ' second one is added only below the drive root. For example "D:\Photos" gives
         ' "D:\Photos\a.jpg", and "D:\" gives "D:\a.jpg".
-        If targetf <> DrivePachHDD Then
+        If targetf <> DrivePathHDD Then
             targetImage = targetf & "\" & Form1.FileList.Text
         Else
             targetImage = targetf & Form1.FileList.Text
@@ -259,12 +259,12 @@ Module Module1
         ' This strips one folder level. "C:\Photos\2020" becomes "C:\Photos", and "C:\Photos"
         ' becomes "C:", which the next check turns back into "C:\". At the root, "C:\" becomes
         ' "C:" and is restored the same way, so going back never leaves the drive.
-        If targetf & "\" <> DrivePachHDD Then
+        If targetf & "\" <> DrivePathHDD Then
             Dim iCurPos As Integer = targetf.LastIndexOf("\")
             targetf = targetf.Substring(0, iCurPos)
         End If
-        If targetf & "\" = DrivePachHDD Then
-            targetf = DrivePachHDD
+        If targetf & "\" = DrivePathHDD Then
+            targetf = DrivePathHDD
         End If
         Form1.txtTarget.Text = targetf
         Form1.FileList.Items.Clear()
@@ -280,12 +280,12 @@ Module Module1
         On Error Resume Next
         ' This uses the same one-level strip as NavigationBack, applied to the FormCopy path and
         ' its drive root.
-        If targetfNew & "\" <> DrivePachHDD2 Then
+        If targetfNew & "\" <> DrivePathHDD2 Then
             Dim iCurPos As Integer = targetfNew.LastIndexOf("\")
             targetfNew = targetfNew.Substring(0, iCurPos)
         End If
-        If targetfNew & "\" = DrivePachHDD2 Then
-            targetfNew = DrivePachHDD2
+        If targetfNew & "\" = DrivePathHDD2 Then
+            targetfNew = DrivePathHDD2
         End If
         FormCopy.txtTarget2.Text = targetfNew
         Call LoadFilesList2()
@@ -337,10 +337,10 @@ Module Module1
 
     Function SetInfo() As Integer
         Form1.lblFile.Text = targetImage
-        Form1.lblDimenssion.Text = "Широчина: " & ImageWidth & " @ Височина: " & ImageHeight
+        Form1.lblDimension.Text = "Широчина: " & ImageWidth & " @ Височина: " & ImageHeight
         Form1.lblDpiW.Text = "Вертикална резолюция: " & ImageDpi
         Form1.lblDpiH.Text = "Хоризонтална резолюция: " & ImageDpi2
-        If targetf <> DrivePachHDD Then
+        If targetf <> DrivePathHDD Then
             Path1 = targetf & "\" & Form1.FileList.Text
         Else
             Path1 = targetf & Form1.FileList.Text
@@ -515,12 +515,12 @@ Module Module1
             ' When the folder is created, the window moves into it and its subfolders are
             ' reloaded. When it already exists, only the warning label is shown.
             If My.Computer.FileSystem.DirectoryExists(targetfNew & "\" & FormCopy.txtFolderName.Text) = True Then
-                FormCopy.lblExostingFolder.Visible = True
+                FormCopy.lblExistingFolder.Visible = True
             Else
                 MkDir(targetfNew & "\" & FormCopy.txtFolderName.Text)
                 targetfNew = targetfNew & "\" & FormCopy.txtFolderName.Text
                 Call LoadFilesList2()
-                FormCopy.lblExostingFolder.Visible = False
+                FormCopy.lblExistingFolder.Visible = False
             End If
         End If
     End Function
@@ -559,7 +559,7 @@ Module Module1
     Function MultipleRename() As Integer
         Dim NewName, Separation As String
         On Error Resume Next
-        Select Case FormMultipleR.comboSeprationI.SelectedIndex
+        Select Case FormMultipleR.comboSeparationI.SelectedIndex
             Case 0
                 Separation = ""
             Case 1

@@ -66,7 +66,7 @@ Public Class CopyRenameTests
         copy.btnHome2.PerformClick()
         copy.txtFolderName.Text = "new"
         copy.btnNewFolder.PerformClick()
-        Assert.True(copy.lblExostingFolder.Visible)
+        Assert.True(copy.lblExistingFolder.Visible)
         Assert.Equal(Drive & "other", targetfNew)
     End Sub
 
@@ -113,7 +113,7 @@ Public Class CopyRenameTests
                 Dim batch = DirectCast(box, FormMultipleR)
                 batch.txtMainName.Text = "trip"
                 batch.txtIndexStartAt.Value = 5
-                batch.comboSeprationI.SelectedIndex = 6
+                batch.comboSeparationI.SelectedIndex = 6
                 batch.btnSetNames.PerformClick()
             End Sub)
         Assert.Equal({"Групово преименуване ..."}, boxes)
@@ -137,7 +137,7 @@ Public Class CopyRenameTests
         batch = Forms.FormMultipleR
         batch.Show()
         batch.txtMainName.Text = "y"
-        batch.comboSeprationI.SelectedIndex = 8
+        batch.comboSeparationI.SelectedIndex = 8
         MultipleRename()
         Assert.Equal({"y#0.jpg", "y#1.png"}, Files("pics").Where(Function(f) f.StartsWith("y")))
     End Sub
