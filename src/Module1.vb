@@ -16,10 +16,10 @@ Module Module1
     Public PicBoxLocX As String
     Public ImageHeight As String
     Public ImageWidth As String
-    Public ImageDpi As String
-    Public ImageDpi2 As String
+    Public ImageDpiVertical As String
+    Public ImageDpiHorizontal As String
     Public SizeFileFull As String
-    Public Path1 As String
+    Public ImagePath As String
     Public DecimalNumber0 As String
     Public targetToCopy As String
     Public targetFromCopy As String
@@ -235,8 +235,8 @@ Module Module1
                 End If
                 ImageHeight = img.Size.Height
                 ImageWidth = img.Size.Width
-                ImageDpi = img.VerticalResolution
-                ImageDpi2 = img.HorizontalResolution
+                ImageDpiVertical = img.VerticalResolution
+                ImageDpiHorizontal = img.HorizontalResolution
                 ' The zoom range runs from the reset width up to twice that width, which is 420 to
                 ' 840.
                 Form1.TrackBar1.Minimum = Form1.PictureBox1.Width
@@ -338,15 +338,15 @@ Module Module1
     Function SetInfo() As Integer
         Form1.lblFile.Text = targetImage
         Form1.lblDimension.Text = "Широчина: " & ImageWidth & " @ Височина: " & ImageHeight
-        Form1.lblDpiW.Text = "Вертикална резолюция: " & ImageDpi
-        Form1.lblDpiH.Text = "Хоризонтална резолюция: " & ImageDpi2
+        Form1.lblDpiW.Text = "Вертикална резолюция: " & ImageDpiVertical
+        Form1.lblDpiH.Text = "Хоризонтална резолюция: " & ImageDpiHorizontal
         If targetf <> DrivePathHDD Then
-            Path1 = targetf & "\" & Form1.FileList.Text
+            ImagePath = targetf & "\" & Form1.FileList.Text
         Else
-            Path1 = targetf & Form1.FileList.Text
+            ImagePath = targetf & Form1.FileList.Text
         End If
-        If File.Exists(Path1) Then
-            Dim info As FileInfo = New FileInfo(Path1)
+        If File.Exists(ImagePath) Then
+            Dim info As FileInfo = New FileInfo(ImagePath)
             Dim siz As Long = info.Length
             SizeFileFull = siz.ToString()
             ' SizeFileFull is a String that is converted to a number in each comparison. After the
@@ -594,21 +594,21 @@ Module Module1
         For i = 0 To Form1.FileList2.Items.Count - 1
             If Form1.FileList2.GetItemChecked(i) = True Then
                 CountI2 = CountI2 + 1
-                Dim sAStr As String = targetf & "\" & Form1.FileList2.Items(i)
-                Dim ExtName As String = System.IO.Path.GetExtension(sAStr)
+                Dim OldName As String = targetf & "\" & Form1.FileList2.Items(i)
+                Dim ExtName As String = System.IO.Path.GetExtension(OldName)
                 If FormMultipleR.comboPositionI.SelectedIndex = 0 Then
                     NewName = FormMultipleR.txtMainName.Text & Separation & CountI2 & ExtName
                 End If
                 If FormMultipleR.comboPositionI.SelectedIndex = 1 Then
                     NewName = CountI2 & Separation & FormMultipleR.txtMainName.Text & ExtName
                 End If
-                If File.Exists(sAStr) Then
+                If File.Exists(OldName) Then
                     If System.IO.File.Exists(targetf & "\" & NewName) = False Then
-                        My.Computer.FileSystem.RenameFile(sAStr, NewName)
+                        My.Computer.FileSystem.RenameFile(OldName, NewName)
                     Else
                         ' If the numbered name is taken, "NewRenamed-" is put in front of it
                         ' rather than overwriting the existing file.
-                        My.Computer.FileSystem.RenameFile(sAStr, "NewRenamed-" & NewName)
+                        My.Computer.FileSystem.RenameFile(OldName, "NewRenamed-" & NewName)
                     End If
                 End If
             End If
