@@ -168,10 +168,9 @@ Public Class Form1
             If CheckBox1.Checked = True Then
                 On Error Resume Next
                 Dim iCount As Integer
-                Dim bValue As Boolean = True
 
                 For iCount = 0 To FileList2.Items.Count - 1
-                    FileList2.SetItemChecked(iCount, bValue)
+                    FileList2.SetItemChecked(iCount, True)
                 Next
 
             End If
@@ -179,10 +178,9 @@ Public Class Form1
             If CheckBox1.Checked = False Then
                 On Error Resume Next
                 Dim iCount As Integer
-                Dim bValue As Boolean = False
 
                 For iCount = 0 To FileList2.Items.Count - 1
-                    FileList2.SetItemChecked(iCount, bValue)
+                    FileList2.SetItemChecked(iCount, False)
                 Next
 
 

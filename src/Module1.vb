@@ -20,11 +20,8 @@ Module Module1
     Public ImageDpiHorizontal As String
     Public SizeFileFull As String
     Public ImagePath As String
-    Public DecimalNumber0 As String
     Public targetToCopy As String
     Public targetFromCopy As String
-    Public targetSelect As String
-    Public fullPath As String
     Public CountImage As Double
     Public Selected As Boolean
     Public previous As Double = 0
@@ -99,8 +96,7 @@ Module Module1
     '====================================================
 
     Function SetImageType() As Integer
-        Dim j As Integer = Form1.FileTypeList.SelectedIndex
-        Select Case j
+        Select Case Form1.FileTypeList.SelectedIndex
             Case 0
                 Dim i As Integer
                 ' With "all types" chosen, the six patterns are listed one after another into the
@@ -355,20 +351,17 @@ Module Module1
             ' MB".
             If SizeFileFull < 1024 * 1024 Then
                 SizeFileFull = SizeFileFull / 1024
-                DecimalNumber0 = SizeFileFull
-                SizeFileFull = FormatNumber(DecimalNumber0, 2)
+                SizeFileFull = FormatNumber(SizeFileFull, 2)
                 Form1.lblSize.Text = SizeFileFull & " KB"
             End If
             If SizeFileFull >= 1024 * 1024 And SizeFileFull <= 1024 * 1024 * 1024 - 1 Then
                 SizeFileFull = SizeFileFull / (1024 * 1024)
-                DecimalNumber0 = SizeFileFull
-                SizeFileFull = FormatNumber(DecimalNumber0, 2)
+                SizeFileFull = FormatNumber(SizeFileFull, 2)
                 Form1.lblSize.Text = SizeFileFull & " MB"
             End If
             If SizeFileFull > 1024 * 1024 * 1024 Then
                 SizeFileFull = SizeFileFull / (1024 * 1024 * 1024)
-                DecimalNumber0 = SizeFileFull
-                SizeFileFull = FormatNumber(DecimalNumber0, 2)
+                SizeFileFull = FormatNumber(SizeFileFull, 2)
                 Form1.lblSize.Text = SizeFileFull & " GB"
             End If
         End If
@@ -408,26 +401,23 @@ Module Module1
 
     Function GetSelectedImg() As Integer
         CountImage = 0
-        targetSelect = ""
-        targetSelect = targetfNew
         If targetfNew <> "" Then
             Dim i As Integer
             For i = 0 To Form1.FileList2.Items.Count - 1
                 If Form1.FileList2.GetItemChecked(i) = True Then
                     targetFromCopy = targetf & "\" & Form1.FileList2.Items(i)
-                    fullPath = targetf & "\" & Form1.FileList2.Items(i)
-                    Dim fileName As String = Path.GetFileName(fullPath)
-                    targetToCopy = targetSelect & "\" & fileName
+                    Dim fileName As String = Path.GetFileName(targetFromCopy)
+                    targetToCopy = targetfNew & "\" & fileName
                     ' If a file of that name exists, the copy is made as "CopyOf_" plus the name,
                     ' and "CopyOf_" is put in front again for as long as that name is taken too.
                     If File.Exists(targetToCopy) = False Then
                         File.Copy(targetFromCopy, targetToCopy)
                         CountImage = CountImage + 1
                     Else
-                        targetToCopy = targetSelect & "\CopyOf_" & fileName
+                        targetToCopy = targetfNew & "\CopyOf_" & fileName
                         Do While File.Exists(targetToCopy)
                             fileName = "CopyOf_" & fileName
-                            targetToCopy = targetSelect & "\CopyOf_" & fileName
+                            targetToCopy = targetfNew & "\CopyOf_" & fileName
                         Loop
                         File.Copy(targetFromCopy, targetToCopy)
                         CountImage = CountImage + 1
@@ -656,8 +646,7 @@ Module Module1
         If File.Exists(targetImage) = False Then Exit Function
         ' Setting Normal replaces every attribute, including read-only and archive, not just
         ' Hidden.
-        Dim Normal As FileAttributes = FileAttributes.Normal
-        File.SetAttributes(targetImage, Normal)
+        File.SetAttributes(targetImage, FileAttributes.Normal)
     End Function
 
 End Module
